@@ -1900,4 +1900,64 @@ Partial Public Class Form1
 
 #End Region
 
+    'A click on a colour of the palette makes it the current colour.
+    Private Sub Palette_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
+            Button1.Click, Button2.Click, Button3.Click, Button4.Click, Button5.Click, Button6.Click, _
+            Button8.Click, Button9.Click, Button10.Click, Button11.Click, Button12.Click, Button13.Click, _
+            Button14.Click, Button15.Click, Button16.Click, Button17.Click, Button18.Click, Button19.Click, _
+            Button20.Click, Button22.Click, Button23.Click, Button24.Click, Button25.Click, Button26.Click, _
+            Button27.Click, Button28.Click, Button29.Click, Button30.Click, Button31.Click, Button32.Click
+        Button7.BackColor = CType(sender, Button).BackColor
+    End Sub
+
+    Private Sub Button21_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button21.Click
+        If ColorDialog1.ShowDialog() = DialogResult.OK Then
+            Button7.BackColor = ColorDialog1.Color
+        End If
+    End Sub
+
+    'A click on a thumbnail puts a fresh 32-bit copy of its picture on the canvas.
+    Private Sub Gallery_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
+            PictureBox1.Click, PictureBox3.Click, PictureBox5.Click, PictureBox15.Click, PictureBox16.Click, PictureBox17.Click, _
+            PictureBox19.Click, PictureBox20.Click, PictureBox21.Click, PictureBox22.Click, PictureBox23.Click, PictureBox24.Click, _
+            PictureBox25.Click, PictureBox26.Click, PictureBox29.Click, PictureBox30.Click, PictureBox33.Click, PictureBox34.Click, _
+            PictureBox39.Click, PictureBox40.Click, PictureBox43.Click, PictureBox44.Click, PictureBox47.Click, PictureBox48.Click, _
+            PictureBox51.Click, PictureBox52.Click, PictureBox55.Click, PictureBox56.Click, PictureBox59.Click, PictureBox60.Click, _
+            PictureBox63.Click, PictureBox64.Click, PictureBox67.Click, PictureBox68.Click, PictureBox71.Click, PictureBox72.Click, _
+            PictureBox79.Click, PictureBox80.Click, PictureBox87.Click, PictureBox88.Click
+        PicDisplay.Image = New Bitmap(CType(sender, PictureBox).Image)
+    End Sub
+
+    Private Sub PicDisplay_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PicDisplay.MouseClick
+        If e.X < PicDisplay.Image.Width And e.Y < PicDisplay.Image.Height Then
+            Dim bmp As New Bitmap(PicDisplay.Image)
+            FloodFill(bmp, e.X, e.Y, Button7.BackColor)
+            PicDisplay.Image = bmp
+        End If
+    End Sub
+
+    'Fills the 4-connected region of pixels that have the colour of pixel (x, y).
+    Private Sub FloodFill(ByVal bmp As Bitmap, ByVal x As Integer, ByVal y As Integer, ByVal fillColor As Color)
+        Dim w As Integer = bmp.Width
+        Dim data As BitmapData = bmp.LockBits(New Rectangle(0, 0, w, bmp.Height), ImageLockMode.ReadWrite, PixelFormat.Format32bppArgb)
+        Dim pixels(w * bmp.Height - 1) As Integer
+        System.Runtime.InteropServices.Marshal.Copy(data.Scan0, pixels, 0, pixels.Length)
+        Dim target As Integer = pixels(y * w + x)
+        Dim fill As Integer = fillColor.ToArgb()
+        Dim todo As New Stack(Of Integer)
+        If target <> fill Then todo.Push(y * w + x)
+        Do While todo.Count > 0
+            Dim i As Integer = todo.Pop()
+            If pixels(i) = target Then
+                pixels(i) = fill
+                If i Mod w > 0 Then todo.Push(i - 1)
+                If i Mod w < w - 1 Then todo.Push(i + 1)
+                If i >= w Then todo.Push(i - w)
+                If i + w < pixels.Length Then todo.Push(i + w)
+            End If
+        Loop
+        System.Runtime.InteropServices.Marshal.Copy(pixels, 0, data.Scan0, pixels.Length)
+        bmp.UnlockBits(data)
+    End Sub
+
 End Class
