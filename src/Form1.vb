@@ -1960,4 +1960,33 @@ Partial Public Class Form1
         bmp.UnlockBits(data)
     End Sub
 
+    'The page is the canvas, with its fills, scaled to fit inside the margins.
+    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        Dim img As Image = PicDisplay.Image
+        Dim scale As Single = Min(e.MarginBounds.Width / img.Width, e.MarginBounds.Height / img.Height)
+        e.Graphics.DrawImage(img, e.MarginBounds.X, e.MarginBounds.Y, img.Width * scale, img.Height * scale)
+    End Sub
+
+    Private Sub Button33_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button33.Click
+        PrintDialog1.Document = PrintDocument1
+        If PrintDialog1.ShowDialog() = DialogResult.OK Then
+            PrintDocument1.Print()
+        End If
+    End Sub
+
+    Private Sub Button34_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button34.Click
+        PrintPreviewDialog1.Document = PrintDocument1
+        PrintPreviewDialog1.ShowDialog()
+    End Sub
+
+    Private Sub Button35_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button35.Click
+        PageSetupDialog1.Document = PrintDocument1
+        PageSetupDialog1.ShowDialog()
+    End Sub
+
+    Private Sub Button37_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button37.Click
+        PrintDialog2.Document = PrintDocument1
+        PrintDialog2.ShowDialog()
+    End Sub
+
 End Class

@@ -14,9 +14,9 @@ Public Class ColouringTests
         Using form As New Form1()
             form.Show()
             form.ColorDialog1.Color = Color.Lime
-            Ui.Answer("Cancel", AddressOf form.Button21.PerformClick)
+            Ui.Answer(AddressOf form.Button21.PerformClick, "Cancel")
             Assert.Equal(Color.Red.ToArgb(), form.Button7.BackColor.ToArgb())
-            Ui.Answer("OK", AddressOf form.Button21.PerformClick)
+            Ui.Answer(AddressOf form.Button21.PerformClick, "OK")
             Assert.Equal(Color.Lime.ToArgb(), form.Button7.BackColor.ToArgb())
         End Using
     End Sub

@@ -15,16 +15,22 @@ Friend Module Ui
         GetType(Control).GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, New Object() {e})
     End Sub
 
-    'Runs open, which shows a modal dialog, and clicks the dialog's button captioned caption.
-    Friend Sub Answer(ByVal caption As String, ByVal open As Action)
+    'Runs open, which shows a modal dialog, and clicks the dialog's controls captioned captions in turn;
+    'with no captions it closes the dialog.
+    Friend Sub Answer(ByVal open As Action, ByVal ParamArray captions As String())
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick,
             Sub()
                 For Each form As Form In Application.OpenForms
-                    Dim button As Button = Find(form, caption)
-                    If form.Modal AndAlso button IsNot Nothing Then
+                    If form.Modal AndAlso (captions.Length = 0 OrElse Find(form, captions(0)) IsNot Nothing) Then
                         timer.Stop()
-                        button.PerformClick()
+                        For Each caption As String In captions
+                            Click(Find(form, caption))
+                        Next
+                        If captions.Length = 0 Then
+                            Application.DoEvents()
+                            form.Close()
+                        End If
                         Exit For
                     End If
                 Next
@@ -34,10 +40,10 @@ Friend Module Ui
         timer.Dispose()
     End Sub
 
-    Private Function Find(ByVal parent As Control, ByVal caption As String) As Button
+    Private Function Find(ByVal parent As Control, ByVal caption As String) As Control
         For Each child As Control In parent.Controls
-            If TypeOf child Is Button AndAlso child.Text = caption Then Return CType(child, Button)
-            Dim found As Button = Find(child, caption)
+            If child.Text.Replace("&", "") = caption Then Return child
+            Dim found As Control = Find(child, caption)
             If found IsNot Nothing Then Return found
         Next
         Return Nothing
