@@ -1989,4 +1989,18 @@ Partial Public Class Form1
         PrintDialog2.ShowDialog()
     End Sub
 
+    Private Sub Button36_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button36.Click
+        Close()
+    End Sub
+
+    Private Sub Button38_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button38.Click
+        Dim address As String = System.Configuration.ConfigurationManager.AppSettings("DonateUrl")
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            'Mono's shell execute does not reach xdg-open; hand the address to it directly.
+            Process.Start("xdg-open", address)
+        Else
+            Process.Start(address)
+        End If
+    End Sub
+
 End Class
