@@ -1970,6 +1970,7 @@ Partial Public Class Form1
     Private Sub Button33_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button33.Click
         PrintDialog1.Document = PrintDocument1
         If PrintDialog1.ShowDialog() = DialogResult.OK Then
+            PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController()
             PrintDocument1.Print()
         End If
     End Sub

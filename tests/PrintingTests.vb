@@ -41,6 +41,19 @@ Public Class PrintingTests
         End Using
     End Sub
 
+    'Mono's preview leaves its own controller on the document; a print after it must still reach the printer.
+    <Fact>
+    Public Sub PrintAfterPreviewGoesToThePrinter()
+        Using form As New Form1()
+            form.Show()
+            Ui.Answer(AddressOf form.Button34.PerformClick)
+            Dim preview As Boolean = True
+            AddHandler form.PrintDocument1.PrintPage, Sub() preview = form.PrintDocument1.PrintController.IsPreview
+            Ui.Answer(AddressOf form.Button33.PerformClick, "OK")
+            Assert.False(preview)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub LandscapePageSetupReachesThePage()
         Using form As New Form1()
